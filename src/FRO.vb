@@ -162,4 +162,23 @@ Public Class FRO
                              "注：以上计算数据不可用！")
 
     End Sub
+
+    Private Sub BtE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtE.Click
+        Dim Dialog As New SaveFileDialog
+        Dialog.Filter = "文本文件 (*.txt)|*.txt"
+        If Dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then Export(Dialog.FileName)
+    End Sub
+
+    Public Sub Export(ByVal FileName As String)
+        ' 每行一项：名称：数值 单位，名称与单位取自标签
+        Dim Fields(,) As Control = {{Label20, TxtFluid}, {Label19, CmbState}, {Label18, TxtDensity}, {Label13, TxtM}, {Label12, TxtZ}, {Label11, Txtk}, {Label4, TxtViscosity}, {Label1, TxtC}, {Label17, TxtPD}, {Label16, TxtQ}, {Label21, TxtT}, {Label15, TxtP1}, {Label14, TxtP2}, {Label2, Txtd}, {Label3, TxtR}, {Label5, TxtRe}}
+        Dim Lines As String = ""
+        For i As Integer = 0 To Fields.GetUpperBound(0)
+            Dim Words() As String = Fields(i, 0).Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+            Lines &= Words(0) & "：" & Fields(i, 1).Text
+            If Words.Length > 1 Then Lines &= " " & Words(1)
+            Lines &= vbCrLf
+        Next
+        System.IO.File.WriteAllText(FileName, Lines, System.Text.Encoding.UTF8)
+    End Sub
 End Class

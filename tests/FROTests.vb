@@ -94,4 +94,19 @@ Public Class FROTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExportsInputsAndResults()
+        Dim FileName As String = IO.Path.GetTempFileName()
+        Using Form As Global.FRO.FRO = ShownForm()
+            Form.TxtFluid.Text = "水"
+            Calculate(Form, "液态", "1000,,,,,10,0.6,50,1.0,0.8,1")
+            Form.Export(FileName)
+            Dim Lines As String = IO.File.ReadAllText(FileName)
+            Assert.Contains("介质：水", Lines)
+            Assert.Contains("计算流量Q：10 m3/h", Lines)
+            Assert.Contains("孔板孔径d：" & Form.Txtd.Text & " mm", Lines)
+        End Using
+        IO.File.Delete(FileName)
+    End Sub
+
 End Class
