@@ -164,9 +164,10 @@ Public Class FRO
     End Sub
 
     Private Sub BtE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtE.Click
-        Dim Dialog As New SaveFileDialog
-        Dialog.Filter = "文本文件 (*.txt)|*.txt"
-        If Dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then Export(Dialog.FileName)
+        Using Dialog As New SaveFileDialog
+            Dialog.Filter = "文本文件 (*.txt)|*.txt"
+            If Dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then Export(Dialog.FileName)
+        End Using
     End Sub
 
     Public Sub Export(ByVal FileName As String)
