@@ -48,22 +48,18 @@ Public Class FRO
             Case 8, 13
                 ' 退格键、回车键，直接允许输入
             Case 48 To 57
-                ' Once the decimals are full, digits are refused wherever the caret is, even
-                ' before the point.
+                ' Once the decimals are full, digits are refused after the point only; the
+                ' integer part before it can still be edited.
                 If InStr(TargetTextBox.Text, ".") > 0 Then
                     ' 已经输入了小数点
-                    If TargetTextBox.SelectionStart > InStr(TargetTextBox.Text, ".") Then
+                    If TargetTextBox.SelectionStart >= InStr(TargetTextBox.Text, ".") Then
                         ' 插入指针在小数点之后
                         If Len(TargetTextBox.Text) - InStr(TargetTextBox.Text, ".") >= DecimalCount Then
                             ' 已经输入够了小数位数
                             bFlag = True
                         End If
                     Else
-                        ' 插入点在小数点或之前
-                        If Len(TargetTextBox.Text) - InStr(TargetTextBox.Text, ".") >= DecimalCount Then
-                            ' 已经输入够了小数位数
-                            bFlag = True
-                        End If
+                        ' 插入点在小数点或之前：整数部分不受小数位数限制
                     End If
                 End If
             Case Else
