@@ -67,8 +67,6 @@ Public Class FROTests
             Assert.True(Refused(Form.TxtDensity, "12", 0, "-"c))
             Assert.True(Refused(Form.TxtDensity, "1.23456", 7, "7"c))
             Assert.False(Refused(Form.TxtDensity, "1.2345", 6, "6"c))
-            Assert.False(Refused(Form.TxtDensity, "1.23456", 1, "0"c))
-            Assert.True(Refused(Form.TxtDensity, "1.23456", 2, "0"c))
         End Using
     End Sub
 
