@@ -93,7 +93,7 @@ Public Class FRO
         CheckKeyPress(CType(sender, System.Windows.Forms.TextBox), e, False, 8)
     End Sub
 
-    Private Sub TxtD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtPD.KeyPress
+    Private Sub TxtPD_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtPD.KeyPress
         CheckKeyPress(CType(sender, System.Windows.Forms.TextBox), e, False, 5)
     End Sub
 
